@@ -1,0 +1,5 @@
+' Empty partial half of the main window; InitializeComponent in the designer half builds all its
+' controls.
+Public Class Form1
+
+End Class
